@@ -45,7 +45,7 @@ public class Employee
     private string _P_EmployeeDateLastUpdate;
 	
     /// <summary>
-    /// Each of the eighteen C_ columns assigned here has a P_ parameter with the same member
+    /// Each of the seventeen C_ columns assigned here has a P_ parameter with the same member
     /// suffix. A column and its parameter can therefore be found by one name.
     /// </summary>
     public Employee()
